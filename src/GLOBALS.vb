@@ -20,7 +20,8 @@ Module GLOBALS
     Public CanStartLogging As Boolean = False
 
     Public Sub Main()
-
+        Init()
+        Application.Run(frmCONNECT)
     End Sub
 
     Private Sub ClearTextBoxValues(ByVal Page As Control)

@@ -117,8 +117,12 @@ Module SerialModule
             'If you read a lot of small data events the change the size to something smaller
             ThePort.ReadBufferSize = 2000
             ' DataReceived is raised only once this many bytes are waiting, so a shorter reply
-            ' raises no event and has to be read with ReadSerialBuffer.
-            ThePort.ReceivedBytesThreshold = 2000
+            ' raises no event and has to be read with ReadSerialBuffer. Mono has no DataReceived
+            ' event and throws NotImplementedException here, which must not fail the connect.
+            Try
+                ThePort.ReceivedBytesThreshold = 2000
+            Catch ex As NotImplementedException
+            End Try
 
             'Then connect to the port
             ThePort.Open()

@@ -115,6 +115,31 @@ Public Class frmSETUP
 
         End If
 
+        ApplyValue(txtOP1LOWLIMIT, RegisterMap.ANOP1LOLIM)
+        ApplyValue(txtOP1HIGHLIMIT, RegisterMap.ANOP1HILIM)
+        ApplyValue(txtOP2LOWLIMIT, RegisterMap.ANOP2LOLIM)
+        ApplyValue(txtOP2HIGHLIMIT, RegisterMap.ANOP2HILIM)
+        ApplyValue(txtAL1THRESHOLD_INPUT, RegisterMap.AL1THRESHOLD)
+        ApplyValue(txtAL2THRESHOLD_INPUT, RegisterMap.AL2THRESHOLD)
+
+        ' The current-value boxes show what the instrument now holds
+        If frmMAIN.ReadSetup() Then frmMAIN.ShowSetupValues(Me)
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes a red (changed) field to its register pair, as the setpoint is written.
+    ''' </summary>
+    Private Sub ApplyValue(ByVal Box As TextBox, ByVal Addr As Integer)
+
+        If Box.ForeColor = Color.Red Then
+            If Write32BitVal(Addr, ConvertSingleToInts(CSng(Box.Text))) Then
+                Box.ForeColor = Color.Black
+            Else
+                WriteError()
+            End If
+        End If
+
     End Sub
 
     Private Sub WriteError()
