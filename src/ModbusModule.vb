@@ -114,6 +114,8 @@ Module ModbusModule
         Try
             WriteToPort(ThePort.Encoding.GetString(Frame), ThePort)
             Delay(Wait)
+            ' Under Mono ReadExisting waits for a byte when none has come, so no reply is asked for
+            If ThePort.BytesToRead = 0 Then Return New Byte() {}
             Return ThePort.Encoding.GetBytes(ReadSerialBuffer(ThePort))
         Catch ex As Exception
             Return Nothing
