@@ -17,9 +17,11 @@ Public Class Instrument
     Private ReadOnly Output As New List(Of String)
 
     Public Sub New()
+        File.Delete("COM1")
+        File.Delete("INSTRUMENT")
         Socat = Process.Start(New ProcessStartInfo("socat", "pty,link=COM1,raw,echo=0 pty,link=INSTRUMENT,raw,echo=0") With {.UseShellExecute = False})
         For Tries = 1 To 50
-            If File.Exists("INSTRUMENT") Then Exit For
+            If File.Exists("COM1") And File.Exists("INSTRUMENT") Then Exit For
             Thread.Sleep(100)
         Next
         Start()
@@ -177,7 +179,8 @@ Module Harness
     Public Sub MainScreen()
         If Not CommPort.IsOpen OrElse PELTABEXVariables.SlaveAddr <> 1 Then
             Init()
-            Assert.Empty(Connect(1, 1))
+            Connect(1, 1)
+            Assert.True(Forms.frmCONNECT.btnCONTINUE.Enabled)
         End If
         If Not MainStarted Then
             Forms.frmCONNECT.btnCONTINUE.PerformClick()
