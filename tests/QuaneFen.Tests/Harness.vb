@@ -126,18 +126,17 @@ Module Harness
     ''' </summary>
     Public Sub OnUI(ByVal Body As Action)
         Dim Failure As Exception = Nothing
-        Using Done As New ManualResetEventSlim
-            Work.Add(Sub()
-                         Try
-                             Body()
-                         Catch ex As Exception
-                             Failure = ex
-                         Finally
-                             Done.Set()
-                         End Try
-                     End Sub)
-            Done.Wait()
-        End Using
+        Dim Done As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Try
+                         Body()
+                     Catch ex As Exception
+                         Failure = ex
+                     Finally
+                         Done.Set()
+                     End Try
+                 End Sub)
+        If Not Done.Wait(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The forms' thread is still busy, maybe behind a message box.")
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
