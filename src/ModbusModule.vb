@@ -20,6 +20,12 @@ Module ModbusModule
     Public ModbusBusy As Boolean = False
 
     ''' <summary>
+    ''' Counts the requests sent, so the poll can tell when a screen's request came in during its
+    ''' wait and took its reply.
+    ''' </summary>
+    Public ModbusRequests As Integer = 0
+
+    ''' <summary>
     ''' Function 3. Stores the values in modBUSRegisters and returns True only for a whole reply
     ''' from this slave with the right byte count and CRC.
     ''' </summary>
@@ -111,6 +117,7 @@ Module ModbusModule
         Dim Frame() As Byte = Request.Concat(New Byte() {CRC And &HFF, CRC >> 8}).ToArray()
 
         ModbusBusy = True
+        ModbusRequests = ModbusRequests + 1
         Try
             WriteToPort(ThePort.Encoding.GetString(Frame), ThePort)
             Delay(Wait)

@@ -57,6 +57,7 @@ Public Class frmMAIN
 
         ' A request of another screen is waiting for its reply on the port
         If ModbusBusy Then Exit Sub
+        Dim Requests As Integer = ModbusRequests
 
         If ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, 256, 15, 8, Nothing) Then
             CommsError = False
@@ -74,7 +75,8 @@ Public Class frmMAIN
                 End With
                 Chart.EndUpdate()
             End If
-        Else
+        ElseIf ModbusRequests = Requests + 1 Then
+            ' Only when no click of another screen sent its own request during the wait
             CommsError = True
             ShowCommsError()
         End If

@@ -19,7 +19,7 @@ trap 'true' INT
 # Example readings: oxygen, oven, ambient, MSRS volts, pressure, flow; firmware 150; setup values
 while :; do
     "$root/stubs/mono-pty.sh" mono "$root/stubs/Instrument/bin/Debug/net48/Instrument.exe" ./INSTRUMENT \
-        256=20.95 258=750.0 260=23.5 262=1.05 264=1013.2 266=0.8 268=16 269=32768 270=150 \
+        256=20.95 258=750.0 260=23.5 262=1.2 264=1013.2 266=0.8 268=16 269=32768 270=150 \
         304=750.0 280=0.0 282=25.0 284=0.0 286=100.0 288=19.5 290=23.0 || true
     echo "Instrument stand-in stopped: Enter starts it again, Ctrl-D ends."
     read -r answer || break

@@ -70,6 +70,27 @@ Public Class MainScreenTests
     End Sub
 
     <Fact>
+    Public Sub AClickThatReadsDuringThePollIsNoCommsError()
+        Device.SetRegisters(Readings)
+        OnUI(Sub()
+                 MainScreen()
+                 Poll()
+                 Using Click As New Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler Click.Tick, Sub()
+                                                Click.Stop()
+                                                Forms.frmMAIN.btnINFO.PerformClick()
+                                            End Sub
+                     Click.Start()
+                     Poll()
+                 End Using
+                 Assert.True(Forms.frmMISC.Visible)
+                 Assert.False(CommsError)
+                 Assert.Equal("20.95", Forms.frmMAIN.lblOXYGEN.Text)
+                 Forms.frmMISC.btnCLOSE.PerformClick()
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheChartGetsAPointPerChannelEveryChartInterval()
         Device.SetRegisters(Readings)
         OnUI(Sub()
