@@ -81,7 +81,7 @@ Module ModbusModule
     ''' <summary>
     ''' CRC-16 of the Modbus standard (polynomial A001, start FFFF), sent low byte first.
     ''' </summary>
-    Public Function CRC16(ByVal Frame() As Byte, ByVal Length As Integer) As Integer
+    Private Function CRC16(ByVal Frame() As Byte, ByVal Length As Integer) As Integer
 
         Dim CRC As Integer = &HFFFF
 
