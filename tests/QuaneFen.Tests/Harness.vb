@@ -31,12 +31,11 @@ Public Class Instrument
         Dim Mark As Integer = Count()
         Device = New Process With {.StartInfo = New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Instrument.exe") & """ ./INSTRUMENT") With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .RedirectStandardError = True}}
-        AddHandler Device.OutputDataReceived, Sub(s, e)
-                                                  If e.Data IsNot Nothing Then SyncLock Output : Output.Add(e.Data) : End SyncLock
-                                              End Sub
-        AddHandler Device.ErrorDataReceived, Sub(s, e)
-                                                 If e.Data IsNot Nothing Then SyncLock Output : Output.Add(e.Data) : End SyncLock
-                                             End Sub
+        Dim Collect As DataReceivedEventHandler = Sub(s, e)
+                                                      If e.Data IsNot Nothing Then SyncLock Output : Output.Add(e.Data) : End SyncLock
+                                                  End Sub
+        AddHandler Device.OutputDataReceived, Collect
+        AddHandler Device.ErrorDataReceived, Collect
         Device.Start()
         Device.BeginOutputReadLine()
         Device.BeginErrorReadLine()
