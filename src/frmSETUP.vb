@@ -112,8 +112,11 @@ Public Class frmSETUP
         End If
 
         If comboOP1TYPE.ForeColor = Color.Red Then
-
+            ApplyType(comboOP1TYPE, 4)
         End If
+        ApplyType(comboOP2TYPE, 5)
+        ApplyType(comboAL1TYPE, 6)
+        ApplyType(comboAL2TYPE, 7)
 
         ApplyValue(txtOP1LOWLIMIT, RegisterMap.ANOP1LOLIM)
         ApplyValue(txtOP1HIGHLIMIT, RegisterMap.ANOP1HILIM)
@@ -134,6 +137,26 @@ Public Class frmSETUP
 
         If Box.ForeColor = Color.Red Then
             If Write32BitVal(Addr, ConvertSingleToInts(CSng(Box.Text))) Then
+                Box.ForeColor = Color.Black
+            Else
+                WriteError()
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes a red (changed) type box to its bit of the flags register &amp;H10C, the other bits
+    ''' as last read. The box's index is its OutputType or AlarmType value: 0 clears the bit, 1
+    ''' sets it.
+    ''' </summary>
+    Private Sub ApplyType(ByVal Box As ComboBox, ByVal BitNo As Integer)
+
+        If Box.ForeColor = Color.Red Then
+            Dim Flags As Integer = (modBUSRegisters(&H10C) And Not (1 << BitNo)) Or (Box.SelectedIndex << BitNo)
+            If WriteHOLDINGREGISTER(PELTABEXVariables.SlaveAddr, &H10C, Flags, 2, Nothing) Then
+                ' Kept, so a second changed box keeps this one's bit
+                modBUSRegisters(&H10C) = Flags
                 Box.ForeColor = Color.Black
             Else
                 WriteError()

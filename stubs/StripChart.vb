@@ -1,4 +1,4 @@
-' STAND-IN: the strip-chart control that frmMAIN.Chart was is outside code that can't be had.
+' STAND-IN for frmMAIN.Chart's strip-chart control, which is outside code that can't be had here.
 ' This control offers the members the program calls and hands the drawing on to ZedGraph.
 Imports ZedGraph
 

@@ -38,21 +38,24 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub ApplyWritesTheChangedFieldAndOnlyThat()
+    Public Sub ApplyWritesTheChangedFieldsAndOnlyThose()
         Dim Mark As Integer
         OnUI(Sub()
                  With SetupScreen()
                      .txtOP1HIGHLIMIT.Text = "30.5"
+                     .comboOP1TYPE.SelectedIndex = OutputType.Lin
+                     .comboAL2TYPE.SelectedIndex = AlarmType.High
                      Assert.Equal(Color.Red, .txtOP1HIGHLIMIT.ForeColor)
                      Assert.True(.btnAPPLY.Enabled)
                      Mark = Device.Count()
                      Assert.Empty(Answering("OK", Sub() .btnAPPLY.PerformClick()))
-                     Assert.Equal(Color.Black, .txtOP1HIGHLIMIT.ForeColor)
-                     Assert.Equal("30.5", .txtOP1HIGH.Text)
+                     Assert.Equal({Color.Black, Color.Black, Color.Black}, {.txtOP1HIGHLIMIT.ForeColor, .comboOP1TYPE.ForeColor, .comboAL2TYPE.ForeColor})
+                     Assert.Equal({"30.5", "Lin", "High"}, {.txtOP1HIGH.Text, .txtOP1TYPE.Text, .txtAL2TYPE.Text})
                  End With
              End Sub)
+        ' Flags 80 less bit 4 (output 1 Log) is 64, plus bit 7 (alarm 2 High) 192, the other bits kept.
         ' 30.5 is 41F40000: the low word 0 at 282, the high word 16884 at 283
-        Assert.Equal({"Write 0 to register 282", "Write 16884 to register 283"},
+        Assert.Equal({"Write 64 to register 268", "Write 192 to register 268", "Write 0 to register 282", "Write 16884 to register 283"},
                      Device.LinesSince(Mark).Where(Function(Line) Line.StartsWith("Write")))
     End Sub
 
