@@ -78,10 +78,10 @@ Public Class frmLOGGING
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         saveDIALOG.InitialDirectory = Application.StartupPath & "\Log files\"
-        saveDIALOG.ShowDialog()
+        ' A cancel keeps the name already chosen
+        If saveDIALOG.ShowDialog() <> DialogResult.OK Then Exit Sub
         PELTABEXLogging.LogFileName = saveDIALOG.FileName
-        ' The dialog result is not read. A cancel leaves LogFileName overwritten, but a short or
-        ' empty name does not reach the text box or the button state.
+        ' A short or empty name does not reach the text box or the button state.
         If Len(PELTABEXLogging.LogFileName) > 5 Then
             txtLOGFILENAME.Text = PELTABEXLogging.LogFileName
             If PELTABEXLogging.LoggingStartTriggered = False And CanStartLogging = False Then

@@ -140,14 +140,14 @@ Module Harness
     End Sub
 
     ''' <summary>
-    ''' Runs Body while a timer answers every message box with the button named Answer, and returns
-    ''' the boxes' captions.
+    ''' Runs Body while a timer answers every message box or file dialog with the button named Answer,
+    ''' and returns the boxes' captions.
     ''' </summary>
     Public Function Answering(ByVal Answer As String, ByVal Body As Action) As List(Of String)
         Dim Captions As New List(Of String)
         Using Closer As New Windows.Forms.Timer With {.Interval = 200}
             AddHandler Closer.Tick, Sub()
-                                        For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                        For Each Box In Application.OpenForms.Cast(Of Form)().Where(Function(f) {"MessageBoxForm", "DialogForm"}.Contains(f.GetType().Name)).ToList()
                                             Captions.Add(Box.Text)
                                             Box.Controls.OfType(Of Button)().First(Function(b) b.Text = Answer).PerformClick()
                                         Next

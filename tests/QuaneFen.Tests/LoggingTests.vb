@@ -44,6 +44,8 @@ Public Class LoggingTests
         OnUI(Sub()
                  Dim Logging As frmLOGGING = LoggingWindow()
                  Dim FileName As String = PELTABEXLogging.LogFileName
+                 ' A cancelled file chooser keeps the name
+                 Assert.Equal({"Choose a log filename"}, Answering("Cancel", Sub() ClickOn(Logging, "Button2")))
 
                  Logging.btnSTART.PerformClick()
                  Assert.Equal("LOGGING", Forms.frmMAIN.txtLOGGING_INFO.Text)
