@@ -99,7 +99,7 @@ Public Class frmSETUP
 
         Dim mBoolean As Boolean
 
-        If txtSETPOINT.ForeColor = Color.Red Then
+        If txtSETPOINT.ForeColor = Color.Red AndAlso ValidValue(txtSETPOINT) Then
             ' The value goes out as two 16-bit words, low word at register 304 and high word at
             ' 305.
             Dim mInts() As Integer = ConvertSingleToInts(CSng(txtSETPOINT.Text))
@@ -135,7 +135,7 @@ Public Class frmSETUP
     ''' </summary>
     Private Sub ApplyValue(ByVal Box As TextBox, ByVal Addr As Integer)
 
-        If Box.ForeColor = Color.Red Then
+        If Box.ForeColor = Color.Red AndAlso ValidValue(Box) Then
             If Write32BitVal(Addr, ConvertSingleToInts(CSng(Box.Text))) Then
                 Box.ForeColor = Color.Black
             Else
@@ -164,6 +164,15 @@ Public Class frmSETUP
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Reports a box whose text is not a number; the box stays red and is not written.
+    ''' </summary>
+    Private Function ValidValue(ByVal Box As TextBox) As Boolean
+        If IsNumeric(Box.Text) Then Return True
+        MsgBox("""" & Box.Text & """ is not a valid value.", MsgBoxStyle.Critical, "Value error")
+        Return False
+    End Function
 
     Private Sub WriteError()
         MsgBox("An error occured when attempting to write the value to the instrument." & Chr(13) & _

@@ -60,14 +60,19 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub AFailedWriteShowsTheWriteErrorAndStaysRed()
-        OnUI(Sub() SetupScreen().txtAL2THRESHOLD_INPUT.Text = "20.0")
+    Public Sub ABadValueOrAFailedWriteShowsItsErrorAndStaysRed()
+        OnUI(Sub()
+                 With SetupScreen()
+                     .txtSETPOINT.Text = "abc"
+                     .txtAL2THRESHOLD_INPUT.Text = "20.0"
+                 End With
+             End Sub)
         Device.Stop()
         Try
             OnUI(Sub()
                      With Forms.frmSETUP
-                         Assert.Equal({"Write error"}, Answering("OK", Sub() .btnAPPLY.PerformClick()))
-                         Assert.Equal(Color.Red, .txtAL2THRESHOLD_INPUT.ForeColor)
+                         Assert.Equal({"Value error", "Write error"}, Answering("OK", Sub() .btnAPPLY.PerformClick()))
+                         Assert.Equal({Color.Red, Color.Red}, {.txtSETPOINT.ForeColor, .txtAL2THRESHOLD_INPUT.ForeColor})
                          Assert.True(CommsError)
                      End With
                  End Sub)
