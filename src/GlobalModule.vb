@@ -67,11 +67,10 @@ Module GlobalModule
             If (ctrlType Is Nothing OrElse ctrlType.IsAssignableFrom(subCtrl.GetType)) Then
 
                 lControls.Add(subCtrl)
-                ' Descendants of a matching control are added unfiltered; children of a
-                ' non-matching control are not searched.
-                lControls.AddRange(GetChildControls(subCtrl))
 
             End If
+            ' Every control's children are searched with the same filter
+            lControls.AddRange(GetChildControls(subCtrl, ctrlType))
         Next
 
         Return lControls.ToArray(GetType(Control))

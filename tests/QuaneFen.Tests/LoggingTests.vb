@@ -137,6 +137,16 @@ Public Class LoggingTests
     End Sub
 
     <Fact>
+    Public Sub GetChildControlsFindsNestedControlsOfTheTypeOnly()
+        OnUI(Sub()
+                 With Forms.frmLOGGING
+                     Assert.Equal(New Control() {.radioSTOPDELAY, .radioSTOP, .radioSTARTDELAY, .radioSTART}, GetChildControls(Forms.frmLOGGING, GetType(RadioButton)))
+                     Assert.Equal(New Control() {.GroupBox1, .GroupBox3, .GroupBox2}, GetChildControls(Forms.frmLOGGING, GetType(GroupBox)))
+                 End With
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheViewerShowsTheLogFile()
         OnUI(Sub()
                  Dim Logging As frmLOGGING = LoggingWindow()
