@@ -94,7 +94,7 @@ Module SerialModule
         ThePort.DataBits = DataBits
 
         'If the comm port is already connected then disconnect
-        If ThePort.IsOpen Then Connect = DisConnect()
+        If ThePort.IsOpen Then Connect = DisConnect(ThePort)
 
         'Then make a string that we will use to connect to the port
         Dim ConnectionString As String = "COM" & CStr(CommNumber)
@@ -151,13 +151,14 @@ Module SerialModule
     ''' Disconnect from the comm port, if successful then return comm port name,
     ''' if failed then return exception message
     ''' </summary>
-    Public Function DisConnect() As String
+    Public Function DisConnect(Optional ByVal ThePort As System.IO.Ports.SerialPort = Nothing) As String
 
-        ' This always works on CommPort, never on a port passed to Connect.
+        If ThePort Is Nothing Then ThePort = CommPort
+
         Try
 
             'If the port is not connected then say so in the return string and exit
-            If Not CommPort.IsOpen Then
+            If Not ThePort.IsOpen Then
 
                 ' The caller gets a message, not a port name, so it cannot tell this case from
                 ' success by the string's form alone.
@@ -167,14 +168,14 @@ Module SerialModule
             End If
 
             'If the port is connected then clear any incomming/outgoing data from the buffers
-            CommPort.DiscardInBuffer()
-            CommPort.DiscardOutBuffer()
+            ThePort.DiscardInBuffer()
+            ThePort.DiscardOutBuffer()
 
             'Close the port
-            CommPort.Close()
+            ThePort.Close()
 
             'Then tell the main form that all is OK
-            DisConnect = CommPort.PortName
+            DisConnect = ThePort.PortName
 
         Catch ex As Exception
 
