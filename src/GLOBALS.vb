@@ -99,25 +99,23 @@ Module GLOBALS
     ''' </summary>
     Public Sub AppendToLogFile()
         Dim LogLine As String
-        Dim LogFile As System.IO.StreamWriter
 
         Try
-            ' Open the file
-            LogFile = System.IO.File.AppendText(PELTABEXLogging.LogFileName)
-            ' Append a line
-            LogLine = PELTABEXLogging.LogDate & vbTab & PELTABEXLogging.LogTime & vbTab & _
-                PELTABEXVariables.Oxygen_percent & vbTab & PELTABEXVariables.OvenTemp & vbTab & _
-                PELTABEXVariables.AmbientTemp & vbTab & PELTABEXVariables.MSRSVoltage & vbTab & _
-                PELTABEXVariables.Pressure & vbTab & _
-                PELTABEXVariables.FlowRate & vbTab & _
-                PELTABEXVariables.Alarm1Condition & vbTab & PELTABEXVariables.Alarm2Condition & vbTab & _
-                PELTABEXVariables.Information
+            ' Open the file; it is closed at End Using, even when a write fails
+            Using LogFile As System.IO.StreamWriter = System.IO.File.AppendText(PELTABEXLogging.LogFileName)
+                ' Append a line
+                LogLine = PELTABEXLogging.LogDate & vbTab & PELTABEXLogging.LogTime & vbTab & _
+                    PELTABEXVariables.Oxygen_percent & vbTab & PELTABEXVariables.OvenTemp & vbTab & _
+                    PELTABEXVariables.AmbientTemp & vbTab & PELTABEXVariables.MSRSVoltage & vbTab & _
+                    PELTABEXVariables.Pressure & vbTab & _
+                    PELTABEXVariables.FlowRate & vbTab & _
+                    PELTABEXVariables.Alarm1Condition & vbTab & PELTABEXVariables.Alarm2Condition & vbTab & _
+                    PELTABEXVariables.Information
 
-            LogFile.WriteLine(LogLine)
+                LogFile.WriteLine(LogLine)
 
-            LogFile.Flush()
-            ' Close the file
-            LogFile.Close()
+                LogFile.Flush()
+            End Using
         Catch ex As Exception
             ' Any failure, including an empty file name, shows this box on every call and that
             ' line is not written.

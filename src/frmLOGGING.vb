@@ -228,14 +228,13 @@ Public Class frmLOGGING
     End Sub
 
     Public Sub InitLogFile(ByVal fileName As String)
-        Dim MyFile As StreamWriter
         ' AppendText creates a missing file and otherwise appends. Reusing a name adds another
-        ' header block partway through the file.
-        MyFile = System.IO.File.AppendText(fileName)
-        ' The header is a title, a blank line, then ten tab-separated column names.
-        MyFile.WriteLine("PELTABEX log file" & vbNewLine & vbNewLine & "Date" & vbTab & "Time" & vbTab & "Oxygen" & vbTab & "Oven temp." & vbTab & "Amb. temp." & vbTab & "MSRS volts" & vbTab & "Pressure" & vbTab & "Flow" & vbTab & "Alarm 1" & vbTab & "Alarm 2")
-        MyFile.Flush()
-        MyFile.Close()
+        ' header block partway through the file. End Using closes it, even when a write fails.
+        Using MyFile As StreamWriter = System.IO.File.AppendText(fileName)
+            ' The header is a title, a blank line, then ten tab-separated column names.
+            MyFile.WriteLine("PELTABEX log file" & vbNewLine & vbNewLine & "Date" & vbTab & "Time" & vbTab & "Oxygen" & vbTab & "Oven temp." & vbTab & "Amb. temp." & vbTab & "MSRS volts" & vbTab & "Pressure" & vbTab & "Flow" & vbTab & "Alarm 1" & vbTab & "Alarm 2")
+            MyFile.Flush()
+        End Using
 
     End Sub
 
