@@ -150,7 +150,7 @@ Public Class frmCONNECT
                 '=== variable = ReadHOLDINGREGISTERS(obtained from combo box,starting at reg number 256, read 15 regs into [modbusregisters] from 8,)
                 '=== if any failures then return False
                 '==================================================
-                ConnectState = ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, 256, 15, 8, Nothing)
+                ConnectState = ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, RegisterMap.OXYGEN, 15, 8, Nothing)
 
 
                 ' Act on whether the connection is successful or not
@@ -175,18 +175,18 @@ Public Class frmCONNECT
 
 
                 ' Set the firmware age variable
-                If (modBUSRegisters(270) >= 205 And modBUSRegisters(270) < 304) Then
-                    ' Register 270 is 256 + 14, the last of the 15 registers requested. Lower
+                If (modBUSRegisters(RegisterMap.FIRMVERSION) >= 205 And modBUSRegisters(RegisterMap.FIRMVERSION) < 304) Then
+                    ' FIRMVERSION (270) is the last of the 15 registers requested. Lower
                     ' numbers mean newer hardware here: 205 to 303 is old, 107 to 204 is new, and
                     ' anything else (0, under 107, 304 and up) falls to UNKNOWN.
                     PELTABEXVariables.FirmwareAge = FirmwareAge.OLD_HARDWARE
-                ElseIf (modBUSRegisters(270) >= 107 And modBUSRegisters(270) < 205) Then
+                ElseIf (modBUSRegisters(RegisterMap.FIRMVERSION) >= 107 And modBUSRegisters(RegisterMap.FIRMVERSION) < 205) Then
                     PELTABEXVariables.FirmwareAge = FirmwareAge.NEW_HARDWARE
                 Else
                     PELTABEXVariables.FirmwareAge = FirmwareAge.UNKNOWN
                     ' The connected state is already set, so Continue stays enabled even for
                     ' unknown firmware; this box only warns.
-                    MsgBox("An unusual firmware version of " & CUInt(modBUSRegisters(270)) & " has been detected." & vbCr & "Please contact technical support for help." & vbCr & vbCr & "The software will attempt to continue but errors may occur.", MsgBoxStyle.Exclamation, "Unusual firmware")
+                    MsgBox("An unusual firmware version of " & modBUSRegisters(RegisterMap.FIRMVERSION) & " has been detected." & vbCr & "Please contact technical support for help." & vbCr & vbCr & "The software will attempt to continue but errors may occur.", MsgBoxStyle.Exclamation, "Unusual firmware")
                 End If
 
             Else

@@ -59,7 +59,7 @@ Public Class frmMAIN
         If ModbusBusy Then Exit Sub
         Dim Requests As Integer = ModbusRequests
 
-        If ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, 256, 15, 8, Nothing) Then
+        If ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, RegisterMap.OXYGEN, 15, 8, Nothing) Then
             CommsError = False
             ShowReadings()
 
@@ -187,7 +187,7 @@ Public Class frmMAIN
     ''' </summary>
     Public Function ReadSetup() As Boolean
 
-        If ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, 256, 15, 8, Nothing) AndAlso _
+        If ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, RegisterMap.OXYGEN, 15, 8, Nothing) AndAlso _
            ReadHOLDINGREGISTERS(PELTABEXVariables.SlaveAddr, RegisterMap.ANOP1LOLIM, 26, 8, Nothing) Then
             With PELTABEXVariables
                 .OvenSetpoint = CStr(ConvertRegistersToSingle(RegisterMap.OVENSETTEMP))

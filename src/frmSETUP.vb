@@ -100,10 +100,10 @@ Public Class frmSETUP
         Dim mBoolean As Boolean
 
         If txtSETPOINT.ForeColor = Color.Red AndAlso ValidValue(txtSETPOINT) Then
-            ' The value goes out as two 16-bit words, low word at register 304 and high word at
-            ' 305.
+            ' The value goes out as two 16-bit words, low word at OVENSETTEMP (304) and high word
+            ' at 305.
             Dim mInts() As Integer = ConvertSingleToInts(CSng(txtSETPOINT.Text))
-            mBoolean = Write32BitVal(304, mInts)
+            mBoolean = Write32BitVal(RegisterMap.OVENSETTEMP, mInts)
             If mBoolean = False Then
                 WriteError()
             Else
