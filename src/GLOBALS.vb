@@ -127,13 +127,13 @@ Module GLOBALS
     Public Sub Init()
         PELTABEXVariables.Alarm1Condition = False
         PELTABEXVariables.Alarm2Condition = False
-        PELTABEXVariables.FlowRate = ("0.0")
-        PELTABEXVariables.Information = ("")
-        PELTABEXVariables.MSRSVoltage = ("0.0")
-        PELTABEXVariables.OvenTemp = ("0.0")
-        PELTABEXVariables.Oxygen_percent = ("0.00")
-        PELTABEXVariables.Oxygen_ppm = ("0.0")
-        PELTABEXVariables.Pressure = ("0.0")
+        PELTABEXVariables.FlowRate = "0.0"
+        PELTABEXVariables.Information = ""
+        PELTABEXVariables.MSRSVoltage = "0.0"
+        PELTABEXVariables.OvenTemp = "0.0"
+        PELTABEXVariables.Oxygen_percent = "0.00"
+        PELTABEXVariables.Oxygen_ppm = "0.0"
+        PELTABEXVariables.Pressure = "0.0"
         PELTABEXVariables.SlaveAddr = 1
 
         ' Logging related

@@ -2,8 +2,6 @@ Imports System.IO.Ports
 
 Module GlobalModule
 
-    Private DoneInit As Boolean = False
-  
     Private Pause As Byte
     Private WithEvents DelayTimer As New Timer
 

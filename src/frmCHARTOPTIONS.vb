@@ -169,8 +169,8 @@ Public Class frmCHARTOPTIONS
     Private Sub comboUPDATERATE_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles comboUPDATERATE.SelectedIndexChanged
         ' Indexes follow the order of the items added in InitChartOptions. With index -1,
         ' ChartInterval keeps its previous value.
-        Select Case comboUPDATERATE.SelectedIndex()
-            Case Is = 0
+        Select Case comboUPDATERATE.SelectedIndex
+            Case 0
                 GLOBALS.ChartInterval = 2
             Case 1
                 GLOBALS.ChartInterval = 10
@@ -191,7 +191,7 @@ Public Class frmCHARTOPTIONS
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
-        Help.ShowHelp(Me, My.Forms.frmMAIN.HelpProvider1.HelpNamespace, HelpNavigator.TopicId, CStr(135))
+        Help.ShowHelp(Me, My.Forms.frmMAIN.HelpProvider1.HelpNamespace, HelpNavigator.TopicId, "135")
     End Sub
 
 

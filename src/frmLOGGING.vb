@@ -184,8 +184,6 @@ Public Class frmLOGGING
         End If
 
 
-        Dim fname As String = ""
-
         If radioSTOPDELAY.Checked = True Then
             PELTABEXLogging.DelayStopTime = dtPICK_STOP.Value
             PELTABEXLogging.DelayedStop = True

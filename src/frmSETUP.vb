@@ -233,11 +233,11 @@ Public Class frmSETUP
     Private Function ConvertSingleToInts(ByVal SngValue As Single) As Integer()
 
         Dim mBytes() As Byte
-        Dim mInts(2) As Integer
+        Dim mInts(1) As Integer
 
         mBytes = BitConverter.GetBytes(SngValue)
-        mInts(0) = CInt(mBytes(0) + (mBytes(1) * 256))
-        mInts(1) = CInt(mBytes(2) + (mBytes(3) * 256))
+        mInts(0) = mBytes(0) + mBytes(1) * 256
+        mInts(1) = mBytes(2) + mBytes(3) * 256
 
         Return mInts
 
