@@ -261,7 +261,7 @@ Module GLOBALS
         Public AlarmsActiveDuringManualCal As String
         Public DisableAnalogOutputsDuringManualCal As String
         Public AlarmsActiveDuringAutoCal As String
-        Public DisableAnalogOuputsDuringAutoCal As String
+        Public DisableAnalogOutputsDuringAutoCal As String
         Public AutoCalActive As String
         Public ExtPressureControl As String
         Public ExtCalibrationPassword As String

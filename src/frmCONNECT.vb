@@ -111,7 +111,7 @@ Public Class frmCONNECT
 
         Dim ConnectState As Boolean
         Dim CommPortResult As String = ""
-        Dim CommPort As Integer
+        Dim CommNumber As Integer
         Dim slvAddr As Integer
         Dim sTester As Integer
 
@@ -122,7 +122,7 @@ Public Class frmCONNECT
         lblSTATE.Focus()
 
         ' Obtain the comm port number
-        CommPort = comboCOMMNUM.SelectedItem
+        CommNumber = comboCOMMNUM.SelectedItem
 
         ' Change the cursor
         HourGlass(Me)
@@ -132,11 +132,11 @@ Public Class frmCONNECT
 
 
         ' Open serial comms line on com# with  9600 - 8 - none - 1 no rtscts
-        CommPortResult = SerialModule.Connect(CByte(CommPort), modBUSBaud.baud_9600, modBUSDataBits.bits_8, modBUSParity.NONE, modbusStopBits.bits_1, Nothing)
+        CommPortResult = SerialModule.Connect(CByte(CommNumber), modBUSBaud.baud_9600, modBUSDataBits.bits_8, modBUSParity.NONE, modbusStopBits.bits_1, Nothing)
 
 
         ' Act only if the serial port is opened correctly
-        If (CommPortResult = "COM" & CommPort) Then
+        If (CommPortResult = "COM" & CommNumber) Then
             ' Obtain the slave address too
             PELTABEXVariables.SlaveAddr = CByte(comboSLAVEADDR.SelectedItem)
 
@@ -205,7 +205,7 @@ Public Class frmCONNECT
             ' Change back the cursor
             NormalCursor(Me)
 
-            MsgBox("Comm port " & CommPort & " could not be opened." & vbCr & vbCr & "Try another comm port number.", _
+            MsgBox("Comm port " & CommNumber & " could not be opened." & vbCr & vbCr & "Try another comm port number.", _
                        MsgBoxStyle.Critical, "Comm port error")
 
         End If

@@ -156,7 +156,7 @@ Public Class frmMAIN
             .AlarmsActiveDuringManualCal = BitWord(Status, 2)
             .DisableAnalogOutputsDuringManualCal = BitWord(Status, 3)
             .AlarmsActiveDuringAutoCal = BitWord(Status, 4)
-            .DisableAnalogOuputsDuringAutoCal = BitWord(Status, 5)
+            .DisableAnalogOutputsDuringAutoCal = BitWord(Status, 5)
             .AutoCalActive = BitWord(Status, 6)
             .ExtPressureControl = BitWord(Status, 7)
             .ExtCalibrationPassword = BitWord(Status, 8)
@@ -308,7 +308,7 @@ Public Class frmMAIN
             frmMISC.txtALACTDURINGMANCAL.Text = .AlarmsActiveDuringManualCal
             frmMISC.txtDISANOPDURMANCAL.Text = .DisableAnalogOutputsDuringManualCal
             frmMISC.txtALACTDURAUTCAL.Text = .AlarmsActiveDuringAutoCal
-            frmMISC.txtDISANOPDURAUTOCAL.Text = .DisableAnalogOuputsDuringAutoCal
+            frmMISC.txtDISANOPDURAUTOCAL.Text = .DisableAnalogOutputsDuringAutoCal
             frmMISC.txtAUTCALACTIVE.Text = .AutoCalActive
             frmMISC.txtEXTPRESSURECONT.Text = .ExtPressureControl
             frmMISC.txtEXTCALPASSW.Text = .ExtCalibrationPassword

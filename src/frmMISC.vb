@@ -34,20 +34,20 @@ Public Class frmMISC
         
     End Sub
 
-    Private Sub Label41_Click(sender As Object, e As EventArgs) Handles txtOP2TYPE.Click
+    Private Sub txtOP2TYPE_Click(sender As Object, e As EventArgs) Handles txtOP2TYPE.Click
       
     End Sub
 
-    Private Sub Label41_Click_1(sender As Object, e As EventArgs) Handles txtAL2TYPE.Click
+    Private Sub txtAL2TYPE_Click(sender As Object, e As EventArgs) Handles txtAL2TYPE.Click
         
     End Sub
 
 
-    Private Sub Label41_Click_2(sender As Object, e As EventArgs) Handles txtFIRMWARE.Click
+    Private Sub txtFIRMWARE_Click(sender As Object, e As EventArgs) Handles txtFIRMWARE.Click
         
     End Sub
 
-    Private Sub Label41_Click_3(sender As Object, e As EventArgs) Handles txtCALERR.Click
+    Private Sub txtCALERR_Click(sender As Object, e As EventArgs) Handles txtCALERR.Click
       
     End Sub
 End Class
