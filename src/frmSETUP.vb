@@ -111,9 +111,7 @@ Public Class frmSETUP
             End If
         End If
 
-        If comboOP1TYPE.ForeColor = Color.Red Then
-            ApplyType(comboOP1TYPE, 4)
-        End If
+        ApplyType(comboOP1TYPE, 4)
         ApplyType(comboOP2TYPE, 5)
         ApplyType(comboAL1TYPE, 6)
         ApplyType(comboAL2TYPE, 7)
